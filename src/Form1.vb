@@ -1,0 +1,10 @@
+Public Class Form1
+
+    Private Sub cmdCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalculate.Click
+        ' Non-numeric input throws InvalidCastException; 100 gives 13.
+        txtHSTOut.Text = txtInput.Text * 0.13
+        lblDisplay.Text = CDbl(txtHSTOut.Text) + CDbl(txtInput.Text)
+        ' A total of 113 displays in the current culture's currency format.
+        lblDisplay.Text = Format(CDbl(lblDisplay.Text), "Currency")
+    End Sub
+End Class
