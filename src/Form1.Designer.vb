@@ -27,7 +27,7 @@ Partial Class Form1
         Me.txtInput = New System.Windows.Forms.TextBox
         Me.lblAmount = New System.Windows.Forms.Label
         Me.lblHST = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
+        Me.lblTotal = New System.Windows.Forms.Label
         Me.lblDisplay = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
@@ -72,14 +72,14 @@ Partial Class Form1
         Me.lblHST.TabIndex = 4
         Me.lblHST.Text = "HST"
         '
-        'Label3
+        'lblTotal
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(18, 191)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(42, 13)
-        Me.Label3.TabIndex = 5
-        Me.Label3.Text = "TOTAL"
+        Me.lblTotal.AutoSize = True
+        Me.lblTotal.Location = New System.Drawing.Point(18, 191)
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.Size = New System.Drawing.Size(42, 13)
+        Me.lblTotal.TabIndex = 5
+        Me.lblTotal.Text = "TOTAL"
         '
         'lblDisplay
         '
@@ -96,7 +96,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 262)
         Me.Controls.Add(Me.lblDisplay)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblTotal)
         Me.Controls.Add(Me.lblHST)
         Me.Controls.Add(Me.lblAmount)
         Me.Controls.Add(Me.txtInput)
@@ -113,7 +113,7 @@ Partial Class Form1
     Friend WithEvents txtInput As System.Windows.Forms.TextBox
     Friend WithEvents lblAmount As System.Windows.Forms.Label
     Friend WithEvents lblHST As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
     Friend WithEvents lblDisplay As System.Windows.Forms.Label
 
 End Class
