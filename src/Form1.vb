@@ -8,8 +8,7 @@ Public Class Form1
         End If
         ' 100 gives 13.
         txtHSTOut.Text = txtInput.Text * 0.13
-        lblDisplay.Text = CDbl(txtHSTOut.Text) + CDbl(txtInput.Text)
         ' A total of 113 displays in the current culture's currency format.
-        lblDisplay.Text = Format(CDbl(lblDisplay.Text), "Currency")
+        lblDisplay.Text = Format(CDbl(txtHSTOut.Text) + CDbl(txtInput.Text), "Currency")
     End Sub
 End Class
